@@ -212,7 +212,7 @@ Partial Public Class vsarashi
                     point.Text = Val(point.Text) + 1
                     Me.Controls("ten" & point.Text).BackColor = Color.Silver
                 End If
-                If Val(point.Text) + Val(rpoint.Text) = 18 Then
+                If zenbu() Then
                     pa.Text = "パーフェクト"
                     pa.Visible = True
                     pat1.Start()
@@ -227,6 +227,11 @@ Partial Public Class vsarashi
         End If
     End Sub
 
+    'All 18 cans of the round have fallen: a Perfect.
+    Private Function zenbu() As Boolean
+        Return Val(point.Text) + Val(rpoint.Text) = 18
+    End Function
+
     Private Sub pat1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pat1.Tick
         pa.Visible = Not pa.Visible
     End Sub
@@ -240,7 +245,7 @@ Partial Public Class vsarashi
     Private Sub last_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles last.Tick
         last.Stop()
         Dim ten As Integer = Val(point.Text) * 10 + Val(rpoint.Text) * 20
-        If Val(point.Text) + Val(rpoint.Text) = 18 Then ten += 50
+        If zenbu() Then ten += 50
         Me.Controls("rou" & rou.Text).Text = ten
         If Val(rou.Text) < 5 Then
             rou.Text = Val(rou.Text) + 1
