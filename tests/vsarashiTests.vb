@@ -104,8 +104,10 @@ Public Class vsarashiTests
     <Fact>
     Sub A_flying_ball_knocks_down_silver_and_red_cans_and_goes_on()
         Click(f.st)
-        Dim red As Control = RedCans(0)
-        Dim silver As Control = IIf(red Is f.mato1, f.mato2, f.mato1)
+        Dim red As Control = f.mato1
+        Dim silver As Control = f.mato2
+        red.BackColor = Color.Red
+        silver.BackColor = Color.Silver
         AboveBall(red, f.bo1)
         AboveBall(silver, f.bo1)
         ClickBall(f.bo1, f.bo1.Width \ 2)
